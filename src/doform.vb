@@ -1,18 +1,18 @@
 Public Class doform
-    Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkPaypal.LinkClicked
+    Private Sub lnkPaypal_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkPaypal.LinkClicked
         ' The designer sets this link to Visible = False, so it only fires once shown.
         System.Diagnostics.Process.Start("https://www.paypal.me/exampledonor")
         lnkPaypal.LinkVisited = True
         lnkPaypal.VisitedLinkColor = Color.Black
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkKakaoID.LinkClicked
+    Private Sub lnkKakaoID_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkKakaoID.LinkClicked
         Clipboard.SetText(lnkKakaoID.Text)
         lnkKakaoID.LinkVisited = True
         lnkKakaoID.VisitedLinkColor = Color.Black
     End Sub
 
-    Private Sub LinkLabel3_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkKakaoBank.LinkClicked
+    Private Sub lnkKakaoBank_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkKakaoBank.LinkClicked
         ' Dashes are stripped before copying, so "1234-56-7890123" becomes "1234567890123". The
         ' number comes from the label text, so editing the designer text changes what is copied.
         Clipboard.SetText(Replace(lnkKakaoBank.Text, "-", ""))
@@ -20,7 +20,7 @@ Public Class doform
         lnkKakaoBank.VisitedLinkColor = Color.Black
     End Sub
 
-    Private Sub LinkLabel4_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkWooriBank.LinkClicked
+    Private Sub lnkWooriBank_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkWooriBank.LinkClicked
         Clipboard.SetText(Replace(lnkWooriBank.Text, "-", ""))
         lnkWooriBank.LinkVisited = True
         lnkWooriBank.VisitedLinkColor = Color.Black
@@ -67,7 +67,7 @@ Public Class doform
     ''' <summary>
     ''' The label only reads "URL복사" or "Copy URL", so the copied URL is fixed here.
     ''' </summary>
-    Private Sub LinkLabel1_LinkClicked_1(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkUrlCopy.LinkClicked
+    Private Sub lnkUrlCopy_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkUrlCopy.LinkClicked
         Clipboard.SetText("https://qr.kakaopay.com/example")
         lnkUrlCopy.LinkVisited = True
         lnkUrlCopy.VisitedLinkColor = Color.Black
@@ -77,7 +77,7 @@ Public Class doform
     ''' The label text has no scheme, so the full URL is written out twice here. Both copies must
     ''' change together.
     ''' </summary>
-    Private Sub LinkLabel1_LinkClicked_2(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkYoutube.LinkClicked
+    Private Sub lnkYoutube_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkYoutube.LinkClicked
         Process.Start("https://www.youtube.com/channel/UCexamplechannel/")
         Clipboard.SetText("https://www.youtube.com/channel/UCexamplechannel/")
         lnkYoutube.LinkVisited = True
