@@ -35,12 +35,12 @@ Partial Class doform
         Me.lblPhoneNum = New System.Windows.Forms.Label()
         Me.lnkEmail = New System.Windows.Forms.LinkLabel()
         Me.lblEmail = New System.Windows.Forms.Label()
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.picQRcode = New System.Windows.Forms.PictureBox()
         Me.lblQRcode = New System.Windows.Forms.Label()
         Me.lnkUrlCopy = New System.Windows.Forms.LinkLabel()
         Me.lblYoutube = New System.Windows.Forms.Label()
         Me.lnkYoutube = New System.Windows.Forms.LinkLabel()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picQRcode, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'lblPaypal
@@ -181,15 +181,15 @@ Partial Class doform
         Me.lblEmail.TabIndex = 13
         Me.lblEmail.Text = "이메일"
         '
-        'PictureBox1
+        'picQRcode
         '
-        Me.PictureBox1.Image = My.Resources.Resources.kakao_1000
-        Me.PictureBox1.Location = New System.Drawing.Point(500, 51)
-        Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.Size = New System.Drawing.Size(354, 357)
-        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox1.TabIndex = 15
-        Me.PictureBox1.TabStop = False
+        Me.picQRcode.Image = My.Resources.Resources.kakao_1000
+        Me.picQRcode.Location = New System.Drawing.Point(500, 51)
+        Me.picQRcode.Name = "picQRcode"
+        Me.picQRcode.Size = New System.Drawing.Size(354, 357)
+        Me.picQRcode.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.picQRcode.TabIndex = 15
+        Me.picQRcode.TabStop = False
         '
         'lblQRcode
         '
@@ -241,7 +241,7 @@ Partial Class doform
         Me.Controls.Add(Me.lblYoutube)
         Me.Controls.Add(Me.lnkUrlCopy)
         Me.Controls.Add(Me.lblQRcode)
-        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.picQRcode)
         Me.Controls.Add(Me.lnkEmail)
         Me.Controls.Add(Me.lblEmail)
         Me.Controls.Add(Me.lnkPhone)
@@ -264,7 +264,7 @@ Partial Class doform
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "프로그램 후원 계좌 안내"
         Me.TopMost = True
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picQRcode, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -282,7 +282,7 @@ Partial Class doform
     Friend WithEvents lblPhoneNum As System.Windows.Forms.Label
     Friend WithEvents lnkEmail As System.Windows.Forms.LinkLabel
     Friend WithEvents lblEmail As System.Windows.Forms.Label
-    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picQRcode As System.Windows.Forms.PictureBox
     Friend WithEvents lblQRcode As System.Windows.Forms.Label
     Friend WithEvents lnkUrlCopy As System.Windows.Forms.LinkLabel
     Friend WithEvents lblYoutube As System.Windows.Forms.Label

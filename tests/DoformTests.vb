@@ -35,7 +35,7 @@ Public Class DoformTests
         Assert.Equal("프로그램 후원 계좌 안내", form.Text)
         Assert.Equal("카카오톡 및 네이버페이 아이디 (클릭시 클립보드로 복사)", form.Controls("lblKakaoID").Text)
         Assert.Equal("URL복사", form.Controls("lnkUrlCopy").Text)
-        Dim picture = DirectCast(form.Controls("PictureBox1"), PictureBox).Image
+        Dim picture = DirectCast(form.Controls("picQRcode"), PictureBox).Image
         Assert.NotNull(picture)
         Assert.Equal(Global.PeldaVik.My.Resources.Resources.kakao_1000.Size, picture.Size)
     End Sub
